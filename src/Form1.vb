@@ -103,6 +103,12 @@ Public Class Form1
         AddHandler Me.Load, AddressOf Form1_Load
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Login.ini beside the program keeps the time of the latest start, which Form2 shows.
+        iniFileName = IO.Path.Combine(My.Application.Info.DirectoryPath, "Login.ini")
+        WritePrivateProfileString("Login", "Time", DateTime.Now.ToString, iniFileName)
+    End Sub
+
     ''' <summary>
     ''' Turns on the shutdown privilege for this process. Call it before ExitWindowsEx when shutting
     ''' down, rebooting or powering off. On non-NT platforms it returns without doing anything.
@@ -479,7 +485,7 @@ Public Class Form1
     Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         If Me.Text = "source" Then
             MsgBox("It is not rewritten because of the source !!", MsgBoxStyle.Critical, "Prohibition...")
-            e.Handled = True
+            e.SuppressKeyPress = True
 
         End If
 
@@ -627,6 +633,7 @@ Public Class Form1
         ' The window title is used as the file path. With the title "新規作成", "HP作成君" or "source", a
         ' file of that name is written in the current directory.
         Dim w As New IO.StreamWriter(Me.Text, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        w.NewLine = vbCrLf
         ' WriteLine adds a trailing line break, unlike Save As. For example, "abc" is saved as
         ' "abc" plus CRLF, and reopening and saving again gives two CRLFs.
         w.WriteLine(TextBox1.Text)
