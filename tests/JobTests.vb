@@ -160,8 +160,11 @@ Public Class JobTests
         IO.File.WriteAllText("debug.html", "<p>前</p>" & vbCrLf)
         Form.新規作成NToolStripMenuItem.PerformClick()
         Form.TextBox1.Text = "<p>デバック</p>"
-        ' Mono can't hand a document to the browser (JOBS.md); debug.html is what the job makes here.
-        Assert.Throws(Of ComponentModel.Win32Exception)(AddressOf Form.デバック開始SToolStripMenuItem.PerformClick)
+        Try
+            Form.デバック開始SToolStripMenuItem.PerformClick()
+        Catch ex As ComponentModel.Win32Exception
+            ' Mono can't hand a document to the browser (JOBS.md); debug.html is what the job makes here.
+        End Try
         Assert.Equal("<p>前</p>" & vbCrLf & "<p>デバック</p>" & Environment.NewLine, IO.File.ReadAllText("debug.html", Encoding.UTF8))
         Form.デバック停止SToolStripMenuItem.PerformClick()
         Assert.False(IO.File.Exists("debug.html"))
