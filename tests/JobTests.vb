@@ -191,18 +191,19 @@ Public Class JobTests
 
     <Fact>
     Public Sub FormatSetsFontAndColourAndCancelKeepsThem()
-        Dim pick As Func(Of String, Action(Of Form)) = Function(size) Sub(f)
-                                                                          Dim dialog As Object = Field(f, "owner")
-                                                                          Dim sizes As ListBox = Field(dialog, "fontsizeListBox")
-                                                                          sizes.SelectedIndex = sizes.FindStringExact(size)
-                                                                          Field(dialog, "colorComboBox").SelectedIndex = 1
-                                                                          Field(dialog, "okButton").PerformClick()
-                                                                      End Sub
-        Answer(AddressOf Form.書式変更AToolStripMenuItem.PerformClick, pick("20"))
+        ' Picks a size and a colour in the font dialog, then presses OK or, with ok False, closes it (Cancel).
+        Dim pick As Func(Of String, Boolean, Action(Of Form)) = Function(size, ok) Sub(f)
+                                                                                     Dim dialog As Object = Field(f, "owner")
+                                                                                     Dim sizes As ListBox = Field(dialog, "fontsizeListBox")
+                                                                                     sizes.SelectedIndex = sizes.FindStringExact(size)
+                                                                                     Field(dialog, "colorComboBox").SelectedIndex = If(ok, 1, 2)
+                                                                                     If ok Then Field(dialog, "okButton").PerformClick()
+                                                                                 End Sub
+        Answer(AddressOf Form.書式変更AToolStripMenuItem.PerformClick, pick("20", True))
         Assert.Equal(20, Form.TextBox1.Font.Size)
         Dim colour As Drawing.Color = Form.TextBox1.ForeColor
         Assert.NotEqual(Drawing.SystemColors.WindowText, colour)
-        Answer(AddressOf Form.書式変更AToolStripMenuItem.PerformClick)
+        Answer(AddressOf Form.書式変更AToolStripMenuItem.PerformClick, pick("36", False))
         Assert.Equal(20, Form.TextBox1.Font.Size)
         Assert.Equal(colour, Form.TextBox1.ForeColor)
     End Sub
