@@ -112,7 +112,7 @@ Partial Class Form1
 		Me.新規作成NToolStripMenuItem.Name = "新規作成NToolStripMenuItem"
 		Me.新規作成NToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
 		Me.新規作成NToolStripMenuItem.Size = New System.Drawing.Size(217, 22)
-		Me.新規作成NToolStripMenuItem.Text = "新規作成(&P)"
+		Me.新規作成NToolStripMenuItem.Text = "新規作成(&N)"
 		'
 		'ファイルを開くOToolStripMenuItem
 		'

@@ -281,6 +281,7 @@ Public Class Form1
         ' page is printed and text past the page edge is not printed.
         Dim myFont As New Font("ＭＳ ゴシック", 12, FontStyle.Bold)
         e.Graphics.DrawString(TextBox1.Text, myFont, Brushes.Black, 10, 10)
+        myFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -321,7 +322,8 @@ Public Class Form1
             MsgBox("Bild cannot be done !!", MsgBoxStyle.Exclamation, "ERROR...")
 
         Else
-
+            ' The previous run's bar and label are removed first.
+            StatusStrip1.Items.Clear()
             label.Text = "ビルド実行中..."
             ProgressBar.Minimum = 0
             ProgressBar.Maximum = 100
@@ -350,9 +352,9 @@ Public Class Form1
     End Sub
 
     Private Sub デバック開始SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles デバック開始SToolStripMenuItem.Click
-        ' The writer opens in append mode, so debug.html builds up text across previews until the
-        ' stop item deletes it. Creating the writer here also creates the file that SetAttributes
-        ' needs below.
+        ' The previous preview is deleted first, so debug.html holds only this text. Creating the
+        ' writer here also creates the file that SetAttributes needs below.
+        IO.File.Delete("debug.html")
         Dim sw As New IO.StreamWriter("debug.html", True, System.Text.Encoding.UTF8)
         Dim ProgressBar As New ToolStripProgressBar
         Dim label As New ToolStripStatusLabel
@@ -361,7 +363,8 @@ Public Class Form1
             sw.Close()
 
         Else
-
+            ' The previous run's bar and label are removed first.
+            StatusStrip1.Items.Clear()
             label.Text = "デバック実行中..."
 
             ProgressBar.Minimum = 0
@@ -402,8 +405,7 @@ Public Class Form1
     End Sub
 
     Private Sub デバック停止SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles デバック停止SToolStripMenuItem.Click
-        ' Deletes the preview file from the current directory, which also resets the text that
-        ' append mode built up.
+        ' Deletes the preview file from the current directory.
         IO.File.Delete("debug.html")
 
     End Sub
@@ -625,18 +627,20 @@ Public Class Form1
             MsgBox("It is not possible to input it !!", MsgBoxStyle.Critical, "ERROR...")
         Else
 
-            TextBox1.AppendText("<img src=""画像ＵＲＬ""></a>")
+            TextBox1.AppendText("<img src=""画像ＵＲＬ"">")
         End If
     End Sub
 
     Private Sub 上書き保存LToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書き保存LToolStripMenuItem.Click
-        ' The window title is used as the file path. With the title "新規作成", "HP作成君" or "source", a
-        ' file of that name is written in the current directory.
+        ' The window title is used as the file path. A title that is no path ("新規作成", "HP作成君" or
+        ' "source") goes to Save As instead.
+        If Not IO.Path.IsPathRooted(Me.Text) Then
+            名前を付けて保存AToolStripMenuItem_Click(sender, e)
+            Exit Sub
+        End If
         Dim w As New IO.StreamWriter(Me.Text, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
-        w.NewLine = vbCrLf
-        ' WriteLine adds a trailing line break, unlike Save As. For example, "abc" is saved as
-        ' "abc" plus CRLF, and reopening and saving again gives two CRLFs.
-        w.WriteLine(TextBox1.Text)
+        ' Like Save As, the text is written as it is, with no line break added.
+        w.Write(TextBox1.Text)
         w.Close()
 
     End Sub

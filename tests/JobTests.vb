@@ -70,13 +70,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub OverwriteWritesToTheTitlesPathWithCrLf()
+    Public Sub OverwriteWritesToTheTitlesPathAndANewDocumentGoesToSaveAs()
         Dim file As String = Path.Combine(Folder, "page.txt")
         Form.新規作成NToolStripMenuItem.PerformClick()
-        Answer(AddressOf Form.名前を付けて保存AToolStripMenuItem.PerformClick, Choose(file))
+        Answer(AddressOf Form.上書き保存LToolStripMenuItem.PerformClick, Choose(file))
+        Assert.False(IO.File.Exists("新規作成"))
         Form.TextBox1.Text = "ホーム"
         Form.上書き保存LToolStripMenuItem.PerformClick()
-        Assert.Equal(ShiftJis.GetBytes("ホーム" & vbCrLf), IO.File.ReadAllBytes(file))
+        Assert.Equal(ShiftJis.GetBytes("ホーム"), IO.File.ReadAllBytes(file))
     End Sub
 
     <Fact>
@@ -156,7 +157,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub DebugAppendsToDebugHtmlAndStopDeletesIt()
+    Public Sub DebugWritesDebugHtmlAndStopDeletesIt()
         IO.File.WriteAllText("debug.html", "<p>前</p>" & vbCrLf)
         Form.新規作成NToolStripMenuItem.PerformClick()
         Form.TextBox1.Text = "<p>デバック</p>"
@@ -165,7 +166,7 @@ Public Class JobTests
         Catch ex As ComponentModel.Win32Exception
             ' Mono can't hand a document to the browser (JOBS.md); debug.html is what the job makes here.
         End Try
-        Assert.Equal("<p>前</p>" & vbCrLf & "<p>デバック</p>" & Environment.NewLine, IO.File.ReadAllText("debug.html", Encoding.UTF8))
+        Assert.Equal("<p>デバック</p>" & Environment.NewLine, IO.File.ReadAllText("debug.html", Encoding.UTF8))
         Form.デバック停止SToolStripMenuItem.PerformClick()
         Assert.False(IO.File.Exists("debug.html"))
     End Sub
