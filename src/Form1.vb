@@ -246,9 +246,9 @@ Public Class Form1
     Private Sub コピーCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles コピーCToolStripMenuItem.Click
         Dim myText As String
         myText = TextBox1.SelectedText
-        Clipboard.SetDataObject(myText.ToString)
+        Clipboard.SetDataObject(myText)
         ' The second call, with True, keeps the text on the clipboard after this program exits.
-        Clipboard.SetDataObject(myText.ToString, True)
+        Clipboard.SetDataObject(myText, True)
 
     End Sub
 
