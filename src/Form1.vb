@@ -444,9 +444,7 @@ Public Class Form1
     Private Sub ソースの表示PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ソースの表示PToolStripMenuItem.Click
         ' source.sce is read from the current directory. The title "source" set below is what
         ' TextBox1_KeyDown checks to refuse edits.
-        Dim myTxt As String = "source.sce"
-
-        If IO.File.Exists(myTxt) = True Then
+        If IO.File.Exists("source.sce") = True Then
             Dim Reader As New System.IO.StreamReader("source.sce", System.Text.Encoding.GetEncoding("Shift-JIS"))
 
             Me.Text = "source"
@@ -646,18 +644,14 @@ Public Class Form1
     End Sub
 
     Private Sub テキスト形式TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles テキスト形式TToolStripMenuItem.Click
-        Dim myTxt As String = "ReadMe.txt"
-
         ' Process.Start opens ReadMe.txt from the current directory with its associated program.
-        System.Diagnostics.Process.Start(myTxt)
+        System.Diagnostics.Process.Start("ReadMe.txt")
 
    End Sub
 
     Private Sub ヘルプサイトへGToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプサイトへGToolStripMenuItem.Click
-        Dim myTxt As String = "http://help-site.example/help_sakusei.html"
-
         ' The URL opens in the default browser.
-        System.Diagnostics.Process.Start(myTxt)
+        System.Diagnostics.Process.Start("http://help-site.example/help_sakusei.html")
 
     End Sub
 End Class
