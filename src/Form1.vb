@@ -164,7 +164,6 @@ Public Class Form1
                         myStream.Close()
                     End If
                 End If
-            Else
             End If
         Else
             TextBox1.Visible = True
