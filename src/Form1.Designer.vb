@@ -31,7 +31,7 @@ Partial Class Form1
 		Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
 		Me.印刷PToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
 		Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
-		Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+		Me.最近使用した時間FToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
 		Me.Logininiを参照SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
 		Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
 		Me.終了XToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -101,7 +101,7 @@ Partial Class Form1
 		'
 		'ファイルFToolStripMenuItem
 		'
-		Me.ファイルFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.新規作成NToolStripMenuItem, Me.ファイルを開くOToolStripMenuItem, Me.ToolStripSeparator1, Me.閉じるCToolStripMenuItem, Me.名前を付けて保存AToolStripMenuItem, Me.上書き保存LToolStripMenuItem, Me.ToolStripSeparator2, Me.印刷PToolStripMenuItem, Me.ToolStripSeparator8, Me.ToolStripMenuItem1, Me.ToolStripSeparator7, Me.終了XToolStripMenuItem})
+		Me.ファイルFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.新規作成NToolStripMenuItem, Me.ファイルを開くOToolStripMenuItem, Me.ToolStripSeparator1, Me.閉じるCToolStripMenuItem, Me.名前を付けて保存AToolStripMenuItem, Me.上書き保存LToolStripMenuItem, Me.ToolStripSeparator2, Me.印刷PToolStripMenuItem, Me.ToolStripSeparator8, Me.最近使用した時間FToolStripMenuItem, Me.ToolStripSeparator7, Me.終了XToolStripMenuItem})
 		Me.ファイルFToolStripMenuItem.Name = "ファイルFToolStripMenuItem"
 		Me.ファイルFToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
 		Me.ファイルFToolStripMenuItem.Text = "ファイル(&F)"
@@ -166,12 +166,12 @@ Partial Class Form1
 		Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
 		Me.ToolStripSeparator8.Size = New System.Drawing.Size(214, 6)
 		'
-		'ToolStripMenuItem1
+		'最近使用した時間FToolStripMenuItem
 		'
-		Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Logininiを参照SToolStripMenuItem})
-		Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-		Me.ToolStripMenuItem1.Size = New System.Drawing.Size(217, 22)
-		Me.ToolStripMenuItem1.Text = "最近使用した時間(&F)"
+		Me.最近使用した時間FToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Logininiを参照SToolStripMenuItem})
+		Me.最近使用した時間FToolStripMenuItem.Name = "最近使用した時間FToolStripMenuItem"
+		Me.最近使用した時間FToolStripMenuItem.Size = New System.Drawing.Size(217, 22)
+		Me.最近使用した時間FToolStripMenuItem.Text = "最近使用した時間(&F)"
 		'
 		'Logininiを参照SToolStripMenuItem
 		'
@@ -561,7 +561,7 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 最近使用した時間FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Logininiを参照SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
